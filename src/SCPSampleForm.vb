@@ -1,6 +1,6 @@
-' Turns the To, Subject and body boxes into a mailto string, has Outlook create and display a mail
-' item from it, and wraps that item in a TMMailItem with a SimpleMergeFactory. The wrapper is kept
-' in TMItem, so it outlives the click handler.
+' Has Outlook create a mail item, fills its To, Subject and Body from the boxes, displays it, and
+' wraps that item in a TMMailItem with a SimpleMergeFactory. The wrapper is kept in TMItem, so it
+' outlives the click handler.
 Imports SendPersonLib
 
 Public Class SCPSampleForm
@@ -27,15 +27,13 @@ Public Class SCPSampleForm
         ' Only the first press builds a message. Once TMItem is set, each later press calls Close
         ' with MESSAGE_CLOSE on that same wrapper, since TMItem is never cleared.
         If TMItem Is Nothing Then
-            Dim TempStringToOpen As String = _
-            "mailto:" + FieldTo.Text _
-            + "?subject=" + FieldSubject.Text _
-            + "&body=" + FieldText.Text
-
             'Create an Outlook item
             OlApplication = New Outlook.Application()
             Dim MyItem As Outlook.MailItem _
-                = DirectCast(OlApplication.CreateItemFromTemplate(TempStringToOpen), Outlook.MailItem)
+                = DirectCast(OlApplication.CreateItem(Outlook.OlItemType.olMailItem), Outlook.MailItem)
+            MyItem.To = FieldTo.Text
+            MyItem.Subject = FieldSubject.Text
+            MyItem.Body = FieldText.Text
 
             MyItem.Display()
             TMItem = New TMMailItem(MyItem, New TMMailItemPlugin.SimpleMergeFactory())

@@ -1,20 +1,17 @@
 ' Stand-in for Outlook, a host program that is not rebuilt here (there is no COM and no Outlook).
-' It builds a mail item from the form's mailto string and "displays" it by writing it to standard output.
+' It hands out an empty mail item and "displays" it by writing it to standard output.
 
 Namespace Outlook
 
+    Public Enum OlItemType
+        olMailItem = 0
+    End Enum
+
     Public Class Application
 
-        ' Reads To, Subject and Body from "mailto:TO?subject=SUBJECT&body=BODY", as given.
-        Public Function CreateItemFromTemplate(ByVal TemplatePath As String) As Object
-            Dim Rest As String = TemplatePath.Substring("mailto:".Length)
-            Dim SubjectAt As Integer = Rest.IndexOf("?subject=")
-            Dim BodyAt As Integer = Rest.IndexOf("&body=", SubjectAt)
-            Dim Item As New MailItem()
-            Item.To = Rest.Substring(0, SubjectAt)
-            Item.Subject = Rest.Substring(SubjectAt + "?subject=".Length, BodyAt - SubjectAt - "?subject=".Length)
-            Item.Body = Rest.Substring(BodyAt + "&body=".Length)
-            Return Item
+        ' Gives a new, empty item of the asked type; only mail items are asked for.
+        Public Function CreateItem(ByVal ItemType As OlItemType) As Object
+            Return New MailItem()
         End Function
 
     End Class

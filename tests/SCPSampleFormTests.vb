@@ -13,7 +13,7 @@ Public Class SCPSampleFormTests
         Finally
             Console.SetOut(Previous)
         End Try
-        Return Output.ToString().Split(New String() {Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries)
+        Return Output.ToString().Split(New String() {vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
     End Function
 
     Private Function ShownForm() As SCPSampleForm
@@ -32,6 +32,15 @@ Public Class SCPSampleFormTests
                 "To: ann@example.org;bob@example.org",
                 "Subject: Quarterly report",
                 "Body: Dear colleague, the report is attached."}, Press(Form))
+        End Using
+        Using Form As New SCPSampleForm()
+            Form.Show()
+            Form.FieldSubject.Text = "Q&A? 100% for %NAME%"
+            Assert.Equal(New String() {
+                "To: " & Form.FieldTo.Text,
+                "Subject: Q&A? 100% for %NAME%",
+                "Body: Hello %NAME% (%EMAIL%)!",
+                "I'm glad mail to %JOB_TITLE%"}, Press(Form))
         End Using
     End Sub
 
